@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Text.RegularExpressions
 Imports System.Threading
-Imports Far_Cry_3_Language_Selector
 Imports Xunit
 
 ' The language buttons and EXIT end the whole process, so these tests run the built launcher as
@@ -16,12 +15,12 @@ Public Class GameStartTests
 	Private Sub StartLauncher(withGame As Boolean)
 		Dim built As String = AppDomain.CurrentDomain.BaseDirectory
 		Directory.CreateDirectory(folder)
-		For Each file In Directory.GetFiles(built, "*.dll").Append(Path.Combine(built, "FarCry3LanguageSelector.exe"))
-			IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
+		For Each part In Directory.GetFiles(built, "*.dll").Append(Path.Combine(built, "FarCry3LanguageSelector.exe"))
+			File.Copy(part, Path.Combine(folder, Path.GetFileName(part)))
 		Next
 		If withGame Then
-			IO.File.Copy(Path.Combine(built, "farcry3.exe"), Path.Combine(folder, "farcry3.exe"))
-			IO.File.Copy(Path.Combine(built, "farcry3.exe"), Path.Combine(folder, "farcry3_d3d11.exe"))
+			File.Copy(Path.Combine(built, "farcry3.exe"), Path.Combine(folder, "farcry3.exe"))
+			File.Copy(Path.Combine(built, "farcry3.exe"), Path.Combine(folder, "farcry3_d3d11.exe"))
 		End If
 		Dim start As New ProcessStartInfo("mono", "FarCry3LanguageSelector.exe") With {.WorkingDirectory = folder, .UseShellExecute = False}
 		start.EnvironmentVariables("MONO_IOMAP") = "all"
