@@ -25,7 +25,7 @@ Public Class frmMain
 			' space in offline keeps an unchecked box from leaving a trailing space.
 			farCry3.Arguments = "-language " & language & offline
 
-			Dim farCry3Process As Process = Process.Start(farCry3)
+			Process.Start(farCry3)
 		Catch ex As Exception
 			MsgBox("Failed to start:" & vbCrLf & Application.StartupPath & "\" & farCry3.FileName & " -language " & language, MsgBoxStyle.Critical, "Error starting!")
 		End Try
