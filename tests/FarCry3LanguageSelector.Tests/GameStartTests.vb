@@ -23,7 +23,6 @@ Public Class GameStartTests
 			File.Copy(Path.Combine(built, "farcry3.exe"), Path.Combine(folder, "farcry3_d3d11.exe"))
 		End If
 		Dim start As New ProcessStartInfo("mono", "FarCry3LanguageSelector.exe") With {.WorkingDirectory = folder, .UseShellExecute = False}
-		start.EnvironmentVariables("MONO_IOMAP") = "all"
 		launcher = Process.Start(start)
 		WindowOf("EXIT")
 	End Sub
